@@ -1,0 +1,2 @@
+Partial Class ScalesLogDataSet
+End Class
