@@ -43,5 +43,67 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=TALDANOR;User ID=taldanor;Password=taldanor")> _
+        Public Property DBConnection() As String
+            Get
+                Return CType(Me("DBConnection"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("DBConnection") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property DBConnectionServer() As String
+            Get
+                Return CType(Me("DBConnectionServer"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("DBConnectionServer") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property ServerMode() As String
+            Get
+                Return CType(Me("ServerMode"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ServerMode") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString), _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=TALDANOR;User ID=taldanor;Password=taldanor")> _
+        Public ReadOnly Property CS() As String
+            Get
+                Return CType(Me("CS"), String)
+            End Get
+        End Property
     End Class
+End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+        Friend ReadOnly Property Settings() As Global.TALDANOR.My.MySettings
+            Get
+                Return Global.TALDANOR.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
