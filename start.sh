@@ -14,7 +14,6 @@ if ! answers; then
   trap 'kill $server 2>/dev/null' EXIT
   for _ in $(seq 100); do answers && break; sleep 0.2; done
 fi
-export MONO_IOMAP=all
 if [ -n "${DISPLAY:-}" ]; then
   mono src/bin/Debug/net48/TALDANOR.exe
 else

@@ -62,6 +62,21 @@ Public Class ProductTests
     End Sub
 
     <Fact>
+    Public Sub ListShowsTheErrorWhenTheDatabaseDoesNotAnswer()
+        UI.Run(
+            Sub()
+                MainWindow.DBConn.ConnectionString = "Data Source=127.0.0.1,1;Initial Catalog=TALDANOR;User ID=a;Password=b;Connect Timeout=3"
+
+                Dim oMessages As List(Of String) = AnswerMessages(Sub() MainWindow.mnuProducts.PerformClick())
+
+                Assert.Single(oMessages)
+                Assert.StartsWith("System.Data.SqlClient.SqlException", oMessages(0))
+                Assert.Equal(0, ProgramForms.ProductNavigator.dgItems.Rows.Count)
+                Assert.Equal(ConnectionState.Closed, MainWindow.DBConn.State)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DoubleClickingARowOpensItInTheEditor()
         UI.Run(
             Sub()
