@@ -29,7 +29,7 @@ Friend Class SqlRunner
             Try
                 RunStatement(sStatement, Parameters, DoneToken, Response)
             Catch ex As Exception When TypeOf ex Is SqliteException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidOperationException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
-                Response.Error(50000, If(TypeOf ex Is SqliteException, CType(ex, SqliteException).Message, ex.Message))
+                Response.Error(50000, ex.Message)
                 Return False
             End Try
         Next

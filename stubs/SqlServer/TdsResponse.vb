@@ -25,7 +25,7 @@ Friend Class TdsResponse
         mWriter.Write(Data)
     End Sub
 
-    Public Sub BVarchar(ByVal Text As String)
+    Private Sub BVarchar(ByVal Text As String)
         mWriter.Write(CByte(Text.Length))
         mWriter.Write(Encoding.Unicode.GetBytes(Text))
     End Sub
