@@ -8,8 +8,8 @@ CREATE TABLE Product (
     MasterPackTargetWeight FLOAT,
     MasterPackLowTolerance FLOAT,
     MasterPackHighTolerance FLOAT,
-    EnteredDate VARCHAR(50),
-    EditedDate VARCHAR(50)
+    EnteredDate DATETIME,
+    EditedDate DATETIME
 );
 
 CREATE TABLE ApplicationLog (

@@ -116,8 +116,8 @@ Public Class ProductEntryEdit
                     DBCmd.Parameters.Add(New SqlClient.SqlParameter("@MasterPackHighTolerance", SqlDbType.Float)).Value = Math.Round(GetValue(txtMasterPackHighTolerance.Text), 2)
                     ' Both dates are always added. The UPDATE text references only @EditedDate, so
                     ' an edit keeps the original entered date.
-                    DBCmd.Parameters.Add(New SqlClient.SqlParameter("@EnteredDate", SqlDbType.VarChar)).Value = Now()
-                    DBCmd.Parameters.Add(New SqlClient.SqlParameter("@EditedDate", SqlDbType.VarChar)).Value = Now()
+                    DBCmd.Parameters.Add(New SqlClient.SqlParameter("@EnteredDate", SqlDbType.DateTime)).Value = Now()
+                    DBCmd.Parameters.Add(New SqlClient.SqlParameter("@EditedDate", SqlDbType.DateTime)).Value = Now()
 
                     If txtID.Text <> "" Then
                         DBCmd.ExecuteNonQuery()

@@ -98,9 +98,11 @@ Public Class ProductTests
     End Sub
 
     <Fact>
-    Public Sub SavingANewProductFillsItsIdRoundsWeightsAndStoresEmptyNumbersAsZero()
+    Public Sub SavingANewProductFillsItsIdRoundsWeightsStoresEmptyNumbersAsZeroAndDatesAsDates()
         UI.Run(
             Sub()
+                ' A day-first regional date format must not reach the database as text.
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
                 Dim oEditor As ProductEntryEdit = OpenEditor()
                 Fill(oEditor, "Rounded", "UPC-Rounded", "12.3456")
                 oEditor.txtWeightEach.Text = "1.005001"
@@ -112,6 +114,7 @@ Public Class ProductTests
                 Assert.Equal("0", oEditor.txtMasterPackQty.Text)
                 Assert.NotEqual("", oEditor.txtEnteredBy.Text)
                 Assert.Equal(CLng(oEditor.txtID.Text), CLng(Scalar("SELECT ID FROM Product WHERE Name=@Name", "Rounded")))
+                Assert.Equal(Now, Assert.IsType(Of Date)(Scalar("SELECT EnteredDate FROM Product WHERE Name=@Name", "Rounded")), TimeSpan.FromMinutes(1))
             End Sub)
     End Sub
 
