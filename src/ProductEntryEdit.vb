@@ -13,7 +13,7 @@ Public Class ProductEntryEdit
     ''' <summary>
     ''' Pins the form to the top-left corner each time it opens.
     ''' </summary>
-    Private Sub LabelFormatEntryEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ProductEntryEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Top = 0
         Me.Left = 0
@@ -255,7 +255,7 @@ Public Class ProductEntryEdit
         End If
     End Sub
 
-    Private Sub LabelFormatEntryEdit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub ProductEntryEdit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim Answer As DialogResult = Windows.Forms.DialogResult.No
 
         If NotSaved = True Then

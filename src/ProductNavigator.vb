@@ -3,11 +3,11 @@ Imports System.Data.SqlClient
 
 Public Class ProductNavigator
 
-    Private Sub LabelFormatNavigator_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ProductNavigator_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Top = 0
         Me.Left = 0
 
-        LoadLabelFormats()
+        LoadProducts()
 
     End Sub
 
@@ -21,7 +21,7 @@ Public Class ProductNavigator
     ''' Rebuilds the grid from the Product table. It runs on load and on Refresh, so each step must
     ''' work when the grid already holds rows and columns.
     ''' </summary>
-    Private Sub LoadLabelFormats()
+    Private Sub LoadProducts()
         Const COLUMN_ID As Integer = 0
         Const COLUMN_NAME As Integer = 1
         Const COLUMN_ORACLE_PART_NO As Integer = 2
@@ -188,7 +188,7 @@ Public Class ProductNavigator
             ProductEntryEdit.MdiParent = MDI
             ProductEntryEdit.Show()
             ProductEntryEdit.WindowState = FormWindowState.Normal
-            ' Cell 0 is the ID column. COLUMN_ID is local to LoadLabelFormats, so the literal is
+            ' Cell 0 is the ID column. COLUMN_ID is local to LoadProducts, so the literal is
             ' used here and must stay in step with it.
             ProductEntryEdit.LoadProduct(dgItems.Rows(lIndex).Cells(0).Value)
             ProductEntryEdit.BringToFront()
@@ -206,7 +206,7 @@ Public Class ProductNavigator
     End Sub
 
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
-        LoadLabelFormats()
+        LoadProducts()
 
     End Sub
 End Class
