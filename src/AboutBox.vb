@@ -32,7 +32,7 @@ Public NotInheritable Class AboutBox
 
 #Region " View Events "
 #Region " Control Events "
-    Private Sub OKButton_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
+    Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
         Me.Close()
 
     End Sub

@@ -45,17 +45,17 @@ Public Class DBSettings
     End Sub
 
     Private Sub btnTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTest.Click
-        Dim tempDBName As SqlConnection = New SqlConnection
+        Dim tempDBConn As SqlConnection = New SqlConnection
 
         Try
-            tempDBName.ConnectionString = txtDB.Text
-            tempDBName.Open()
+            tempDBConn.ConnectionString = txtDB.Text
+            tempDBConn.Open()
             MsgBox("Connection Successful")
         Catch
             MsgBox("Unable to connect with this connection string.")
         Finally
             ' This also runs when Open failed; closing an unopened connection does nothing.
-            tempDBName.Close()
+            tempDBConn.Close()
 
         End Try
 
@@ -87,16 +87,16 @@ Public Class DBSettings
     End Sub
 
     Private Sub btnTestServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTestServer.Click
-        Dim tempDBName As SqlConnection = New SqlConnection
+        Dim tempDBConn As SqlConnection = New SqlConnection
 
         Try
-            tempDBName.ConnectionString = txtDBServer.Text
-            tempDBName.Open()
+            tempDBConn.ConnectionString = txtDBServer.Text
+            tempDBConn.Open()
             MsgBox("Connection Successful")
         Catch
             MsgBox("Unable to connect with this connection string.")
         Finally
-            tempDBName.Close()
+            tempDBConn.Close()
 
         End Try
 
