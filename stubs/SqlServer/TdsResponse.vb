@@ -112,37 +112,45 @@ Friend Class TdsResponse
     End Sub
 
     Public Sub Row(ByVal Values As Object(), ByVal Types As ColumnType())
-        mWriter.Write(CByte(&HD1))
-        For i As Integer = 0 To Values.Length - 1
-            Dim oValue As Object = Values(i)
-            Dim bNull As Boolean = oValue Is Nothing OrElse TypeOf oValue Is DBNull
-            Select Case Types(i)
-                Case ColumnType.BigInt, ColumnType.Float, ColumnType.DateTime
-                    If bNull Then
-                        mWriter.Write(CByte(0))
-                    Else
-                        mWriter.Write(CByte(8))
-                        If Types(i) = ColumnType.BigInt Then
-                            mWriter.Write(Convert.ToInt64(oValue, Globalization.CultureInfo.InvariantCulture))
-                        ElseIf Types(i) = ColumnType.Float Then
-                            mWriter.Write(Convert.ToDouble(oValue, Globalization.CultureInfo.InvariantCulture))
+        ' A value that cannot be sent takes back the part of the row already written, so the
+        ' error token that follows stands after whole rows.
+        Dim lStart As Long = mBuffer.Length
+        Try
+            mWriter.Write(CByte(&HD1))
+            For i As Integer = 0 To Values.Length - 1
+                Dim oValue As Object = Values(i)
+                Dim bNull As Boolean = oValue Is Nothing OrElse TypeOf oValue Is DBNull
+                Select Case Types(i)
+                    Case ColumnType.BigInt, ColumnType.Float, ColumnType.DateTime
+                        If bNull Then
+                            mWriter.Write(CByte(0))
                         Else
-                            WriteDateTime(Date.Parse(Convert.ToString(oValue, Globalization.CultureInfo.InvariantCulture), Globalization.CultureInfo.InvariantCulture))
+                            mWriter.Write(CByte(8))
+                            If Types(i) = ColumnType.BigInt Then
+                                mWriter.Write(Convert.ToInt64(oValue, Globalization.CultureInfo.InvariantCulture))
+                            ElseIf Types(i) = ColumnType.Float Then
+                                mWriter.Write(Convert.ToDouble(oValue, Globalization.CultureInfo.InvariantCulture))
+                            Else
+                                WriteDateTime(Date.Parse(Convert.ToString(oValue, Globalization.CultureInfo.InvariantCulture), Globalization.CultureInfo.InvariantCulture))
+                            End If
                         End If
-                    End If
-                Case Else
-                    If bNull Then
-                        mWriter.Write(&HFFFFUS)
-                    Else
-                        Dim aText As Byte() = Encoding.Unicode.GetBytes(Convert.ToString(oValue, Globalization.CultureInfo.InvariantCulture))
-                        If aText.Length > 8000 Then
-                            Throw New InvalidOperationException("A text value longer than 4000 characters cannot be returned.")
+                    Case Else
+                        If bNull Then
+                            mWriter.Write(&HFFFFUS)
+                        Else
+                            Dim aText As Byte() = Encoding.Unicode.GetBytes(Convert.ToString(oValue, Globalization.CultureInfo.InvariantCulture))
+                            If aText.Length > 8000 Then
+                                Throw New InvalidOperationException("A text value longer than 4000 characters cannot be returned.")
+                            End If
+                            mWriter.Write(CUShort(aText.Length))
+                            mWriter.Write(aText)
                         End If
-                        mWriter.Write(CUShort(aText.Length))
-                        mWriter.Write(aText)
-                    End If
-            End Select
-        Next
+                End Select
+            Next
+        Catch
+            mBuffer.SetLength(lStart)
+            Throw
+        End Try
     End Sub
 
     ''' <summary>
